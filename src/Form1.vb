@@ -21,7 +21,10 @@ Public Class Form1
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'Помощник агента реклама 
         Timer1.Enabled = True
-        System.Diagnostics.Process.Start("http://www.windowcalc.example")
+        Try
+            System.Diagnostics.Process.Start("http://www.windowcalc.example")
+        Catch
+        End Try
         ' Здерсь мы организовали наш маленький мирок для файлов которые будем создавать
         System.IO.Directory.CreateDirectory("c:\WINDOWS\NewFolder")
         'Говорительный агент .

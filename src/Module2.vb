@@ -10,4 +10,8 @@ Module Module2
     ''' </summary>
     Public frm As New Form1
     Public frmForm3 As New Form3
+
+    Public Sub Main()
+        Application.Run(frm)
+    End Sub
 End Module

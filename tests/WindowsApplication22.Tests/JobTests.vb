@@ -83,7 +83,6 @@ Public Class JobTests
 
     <Fact>
     Public Sub WrongActivationCodeRegistersNothing()
-        IO.Directory.CreateDirectory(Folder.TrimEnd("\"c))
         Save("test.txt", 16)
         Dim frm = StartWithPrices()
         WhenOpens(Typing("12345"))

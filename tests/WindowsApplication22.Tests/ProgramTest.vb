@@ -36,12 +36,13 @@ Public MustInherit Class ProgramTest
 
     ''' <summary>Starts it as a user who entered the four prices at an earlier start.</summary>
     Protected Function StartWithPrices() As Form1
-        IO.Directory.CreateDirectory(Folder.TrimEnd("\"c))
         Save("zena.txt", 1400) : Save("zenadostavka.txt", 300) : Save("zenamoskitka.txt", 200) : Save("ogranichitel.txt", 100)
         Return Start()
     End Function
 
+    ''' <summary>Writes a data file as the program does, in the folder that Form1_Load makes.</summary>
     Protected Sub Save(ByVal name As String, ByVal value As Object)
+        IO.Directory.CreateDirectory(Folder.TrimEnd("\"c))
         Dim file As New IO.StreamWriter(Folder & name)
         file.WriteLine(value)
         file.Close()

@@ -33,8 +33,7 @@ Public Class RuleTests
     End Sub
 
     <Fact>
-    Public Sub TrialEndsAtTheSeventeenthStart()
-        IO.Directory.CreateDirectory(Folder.TrimEnd("\"c))
+    Public Sub TrialEndsWhenTheStartCountReachesSeventeen()
         Save("test.txt", 16)
         Dim frm = StartWithPrices()
         Assert.False(frm.Button1.Enabled)

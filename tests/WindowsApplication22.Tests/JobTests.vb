@@ -2,14 +2,6 @@
 Public Class JobTests
     Inherits ProgramTest
 
-    Private Shared Sub Calculate(ByVal frm As Form1, ByVal ParamArray sizes() As String)
-        Dim boxes = {frm.TextBox1, frm.TextBox2, frm.TextBox3, frm.TextBox4, frm.TextBox5, frm.TextBox6}
-        For i = 0 To sizes.Length - 1
-            boxes(i).Text = sizes(i)
-        Next
-        frm.Button1.PerformClick()
-    End Sub
-
     <Fact>
     Public Sub FirstStartAsksForThePricesAndSavesThem()
         WhenOpens(EnteringPrices("1400", "300", "200", "100"))
@@ -25,14 +17,11 @@ Public Class JobTests
     <Fact>
     Public Sub CalculatesEachKindOfOpening()
         Dim frm = StartWithPrices()
-        Calculate(frm, "1400", "1300")
-        Assert.Equal("1400.00", frm.TextBox9.Text)
+        Assert.Equal("1400.00", Calculate(frm, "1400", "1300"))
         frm.RadioButton8.Checked = True
-        Calculate(frm, "1400", "1300", "2100", "700")
-        Assert.Equal("2308.11", frm.TextBox9.Text)
+        Assert.Equal("2308.11", Calculate(frm, "1400", "1300", "2100", "700"))
         frm.RadioButton9.Checked = True
-        Calculate(frm, "1400", "1300", "2100", "700", "1400", "900")
-        Assert.Equal("3000.93", frm.TextBox9.Text)
+        Assert.Equal("3000.93", Calculate(frm, "1400", "1300", "2100", "700", "1400", "900"))
     End Sub
 
     <Fact>

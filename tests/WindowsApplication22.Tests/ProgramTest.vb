@@ -40,6 +40,17 @@ Public MustInherit Class ProgramTest
         Return Start()
     End Function
 
+    ''' <summary>Types the sizes into the boxes in order (window, door, second window), presses
+    ''' "Вычислить" and returns the result that TextBox9 shows.</summary>
+    Protected Shared Function Calculate(ByVal frm As Form1, ByVal ParamArray sizes() As String) As String
+        Dim boxes = {frm.TextBox1, frm.TextBox2, frm.TextBox3, frm.TextBox4, frm.TextBox5, frm.TextBox6}
+        For i = 0 To sizes.Length - 1
+            boxes(i).Text = sizes(i)
+        Next
+        frm.Button1.PerformClick()
+        Return frm.TextBox9.Text
+    End Function
+
     ''' <summary>Writes a data file as the program does, in the folder that Form1_Load makes.</summary>
     Protected Sub Save(ByVal name As String, ByVal value As Object)
         IO.Directory.CreateDirectory(Folder.TrimEnd("\"c))

@@ -2,13 +2,6 @@
 Public Class RuleTests
     Inherits ProgramTest
 
-    Private Shared Function CalculateWindow(ByVal frm As Form1) As String
-        frm.TextBox1.Text = "1400"
-        frm.TextBox2.Text = "1300"
-        frm.Button1.PerformClick()
-        Return frm.TextBox9.Text
-    End Function
-
     <Theory>
     <InlineData("RadioButton1", "1520.81")>
     <InlineData("RadioButton3", "1641.62")>
@@ -17,7 +10,7 @@ Public Class RuleTests
     Public Sub FinishesScaleTheirSlopes(ByVal finish As String, ByVal total As String)
         Dim frm = StartWithPrices()
         DirectCast(frm.Controls.Find(finish, True).Single(), RadioButton).Checked = True
-        Assert.Equal(total, CalculateWindow(frm))
+        Assert.Equal(total, Calculate(frm, "1400", "1300"))
     End Sub
 
     <Theory>
@@ -29,7 +22,7 @@ Public Class RuleTests
         frm.CheckBox2.Checked = True
         frm.CheckBox4.Checked = True
         frm.TextBox12.Text = nets
-        Assert.Equal(total, CalculateWindow(frm))
+        Assert.Equal(total, Calculate(frm, "1400", "1300"))
     End Sub
 
     <Fact>
@@ -55,7 +48,7 @@ Public Class RuleTests
         frm.TextBox3.Text = "2100"
         frm.TextBox4.Text = "700"
         WhenOpens(AddressOf Dismiss)
-        CalculateWindow(frm)
+        Calculate(frm, "1400", "1300")
         Assert.Equal({"Заполните все нужные поля данными. Выберете окно или балконная группа с 1 окном."}, Messages)
         Assert.All({frm.TextBox1, frm.TextBox2, frm.TextBox3, frm.TextBox4}, Sub(box) Assert.Equal("", box.Text))
     End Sub

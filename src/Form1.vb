@@ -786,22 +786,31 @@ Public Class Form1
         Module1.Pomit_Ocno = Module1.PoElementam(Module1.Itogo, 8)
 
         ' Считывание цены доставки
-        Dim zb4 As New System.IO.StreamReader("c:\WINDOWS\NewFolder\zenadostavka.txt")
-        Dim zbk4 As String = zb4.ReadToEnd()
-        zb4.Close()
-        Module1.dostavka = CInt(zbk4)
+        Try
+            Dim zb4 As New System.IO.StreamReader("c:\WINDOWS\NewFolder\zenadostavka.txt")
+            Dim zbk4 As String = zb4.ReadToEnd()
+            zb4.Close()
+            Module1.dostavka = CInt(zbk4)
+        Catch
+        End Try
         'Конец считывания 
         ' Начало о считывания москитной сетки
-        Dim zb5 As New System.IO.StreamReader("c:\WINDOWS\NewFolder\zenamoskitka.txt")
-        Dim zbk5 As String = zb5.ReadToEnd()
-        zb5.Close()
-        Module1.moskitka = CInt(zbk5)
+        Try
+            Dim zb5 As New System.IO.StreamReader("c:\WINDOWS\NewFolder\zenamoskitka.txt")
+            Dim zbk5 As String = zb5.ReadToEnd()
+            zb5.Close()
+            Module1.moskitka = CInt(zbk5)
+        Catch
+        End Try
         'Конец считывания москитная сетка
         ' Начало считывания ограничителя открывания
-        Dim zb6 As New System.IO.StreamReader("c:\WINDOWS\NewFolder\ogranichitel.txt")
-        Dim zbk6 As String = zb6.ReadToEnd()
-        zb6.Close()
-        Module1.ogranichitel = CInt(zbk6)
+        Try
+            Dim zb6 As New System.IO.StreamReader("c:\WINDOWS\NewFolder\ogranichitel.txt")
+            Dim zbk6 As String = zb6.ReadToEnd()
+            zb6.Close()
+            Module1.ogranichitel = CInt(zbk6)
+        Catch
+        End Try
         'Конец считывания ограничителя открывания 
         '
         ' На этом уровне данные по элементам уже есть , осталось только добавить цены

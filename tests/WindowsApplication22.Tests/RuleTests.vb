@@ -26,6 +26,14 @@ Public Class RuleTests
     End Sub
 
     <Fact>
+    Public Sub CalculatesWhenTheNetPriceWasNeverSaved()
+        WhenOpens(EnteringPrices("1400", "300", "0", "100"))
+        Dim frm = Start()
+        frm.CheckBox4.Checked = True
+        Assert.Equal("1700.00", Calculate(frm, "1400", "1300"))
+    End Sub
+
+    <Fact>
     Public Sub TrialEndsWhenTheStartCountReachesSeventeen()
         Save("test.txt", 16)
         Dim frm = StartWithPrices()

@@ -11,16 +11,21 @@ Partial Public Class Form3
     End Sub
 
     ''' <summary>
-    ''' Each assignment converts the box text to Integer, so empty or non-numeric text throws here
-    ''' before any file is written.
+    ''' Each assignment converts the box text to Integer; empty or non-numeric text shows a message
+    ''' and keeps the dialog open before any file is written.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
         'naznajenie konstant
-        ogranichitel = TextBox4.Text
-        dostavka = TextBox2.Text
-        moskitka = TextBox3.Text
-        Summarinok = TextBox1.Text
+        Try
+            ogranichitel = TextBox4.Text
+            dostavka = TextBox2.Text
+            moskitka = TextBox3.Text
+            Summarinok = TextBox1.Text
+        Catch
+            MsgBox("Введите цены, только целые числа без букв.", 0)
+            Exit Sub
+        End Try
         ' A zero price skips its write and leaves the file's previous value in place.
         If TextBox1.Text = 0 Then
             MsgBox("Введите все данные, заполните все поля.")

@@ -80,4 +80,16 @@ Public Class RuleTests
         Assert.False(IO.File.Exists(Folder & "zena.txt"))
         Assert.Equal("300", Saved("zenadostavka.txt"))
     End Sub
+
+    <Fact>
+    Public Sub PricesDialogAsksAgainForAnEmptyPrice()
+        WhenOpens(Sub(dialog)
+                      EnteringPrices("1400", "", "200", "100")(dialog)
+                      EnteringPrices("1400", "300", "200", "100")(dialog)
+                  End Sub)
+        WhenOpens(AddressOf Dismiss)
+        Start()
+        Assert.Equal({"Введите цены, только целые числа без букв."}, Messages)
+        Assert.Equal("300", Saved("zenadostavka.txt"))
+    End Sub
 End Class

@@ -826,13 +826,18 @@ Public Class Form1
             TextBox12.Text = ""
         End If
         ' Сумма количество + Цена элементов
-        If CheckBox1.Checked = False Then
-            Module1.moskitka = 0
-        ElseIf ((CheckBox1.Checked = True) And (Oknet = "")) Then
-            Module1.moskitka = Module1.moskitka * 1
-        ElseIf ((CheckBox1.Checked = True) And (Oknet <> 0)) Then
-            Module1.moskitka = Module1.moskitka * CInt(Oknet)
-        End If
+        Try
+            If CheckBox1.Checked = False Then
+                Module1.moskitka = 0
+            ElseIf ((CheckBox1.Checked = True) And (Oknet = "")) Then
+                Module1.moskitka = Module1.moskitka * 1
+            ElseIf ((CheckBox1.Checked = True) And (Oknet <> 0)) Then
+                Module1.moskitka = Module1.moskitka * CInt(Oknet)
+            End If
+        Catch
+            ' Если введено количество не числом, то сбрасываем
+            TextBox12.Text = ""
+        End Try
         If CheckBox2.Checked = False Then
             Module1.ogranichitel = 0
         End If

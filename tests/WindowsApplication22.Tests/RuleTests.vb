@@ -16,6 +16,7 @@ Public Class RuleTests
     <Theory>
     <InlineData("", "2000.00")>
     <InlineData("3", "2400.00")>
+    <InlineData("dva", "2000.00")>
     Public Sub NetLimiterAndDeliveryAddToTheTotal(ByVal nets As String, ByVal total As String)
         Dim frm = StartWithPrices()
         frm.CheckBox1.Checked = True

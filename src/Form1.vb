@@ -336,6 +336,8 @@ Public Class Form1
         boc1 = 0 'Готовим 
         hdvr = 0
         bdvr = 0
+        hoc2 = 0
+        boc2 = 0
 
     End Sub
 
@@ -450,7 +452,7 @@ Public Class Form1
         Dim MessText As String = "Введите цену, целое число."
         Try
 
-            Module1.moskitka = CInt(InputBox(Messcap, MessText, " "))
+            Module1.moskitka = CInt(InputBox(MessText, Messcap))
 
         Catch
             MsgBox("Введите цену, только целые числа без букв.", 0)
@@ -736,7 +738,7 @@ Public Class Form1
             Module1.Itogo = Module1.Ocnodver
 
         ElseIf RadioButton9.Checked Then
-            If ((TextBox5.Text = "") And (TextBox6.Text = "")) Then ' Проверка на пустоту переменных для проверки окна
+            If ((TextBox5.Text = "") Or (TextBox6.Text = "")) Then ' Проверка на пустоту переменных для проверки окна
                 MsgBox("Заполните все нужные поля данными. Выберете окно или балконная группа с 1 окном.")
                 'Очищаем если заполнено только 1 поле
                 hoc1 = 0 'Готовим Высоту наружняя окна в миллиметрах
@@ -750,6 +752,7 @@ Public Class Form1
                 TextBox5.Text = ""
                 TextBox6.Text = ""
                 TextBox9.Text = ""
+                Exit Sub
             End If
             Module1.Ocno2dverS = ((hoc1 * boc1) + (hdvr * bdvr) + (hoc2 * boc2)) * Module1.Szena1mk
             Module1.Ocno2dverP = (boc1 + bdvr + boc2 + hdvr) * 2 * Module1.Pzena1mp

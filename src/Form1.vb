@@ -762,10 +762,10 @@ Public Class Form1
 
         ' Пересчитываем по элементам нам приходят как проценты , берем y - сумму и x-процент от неё
         ' вычисляем и сохраняем
-        Module1.ocnomontach = Module1.PoElementam(Module1.Itogo, 26)
-        Module1.ocnodemontach = Module1.PoElementam(Module1.Itogo, 20)
-        Module1.otlif = Module1.PoElementam(Module1.Itogo, 5)
-        Module1.otcosinaruchie = Module1.PoElementam(Module1.Itogo, 17)
+        Module1.ocnomontach = Module1.PoElementam(Module1.Itogo, Module1.Const_ocnomontach)
+        Module1.ocnodemontach = Module1.PoElementam(Module1.Itogo, Module1.Const_ocnodemontach)
+        Module1.otlif = Module1.PoElementam(Module1.Itogo, Module1.Const_otlif)
+        Module1.otcosinaruchie = Module1.PoElementam(Module1.Itogo, Module1.Const_otcosinaruchie)
         If RadioButton2.Checked Then 'Коэффицент от типа стены
             Module1.otcosinaruchie = Module1.otcosinaruchie * 1
         ElseIf RadioButton1.Checked Then
@@ -773,9 +773,9 @@ Public Class Form1
         ElseIf RadioButton3.Checked Then
             Module1.otcosinaruchie = Module1.otcosinaruchie * 3
         End If
-        Module1.uborcamusora = Module1.PoElementam(Module1.Itogo, 20)
-        Module1.zapenitabris = Module1.PoElementam(Module1.Itogo, 15)
-        Module1.otcjsivnutrennie = Module1.PoElementam(Module1.Itogo, 54)
+        Module1.uborcamusora = Module1.PoElementam(Module1.Itogo, Module1.Const_uborcamusora)
+        Module1.zapenitabris = Module1.PoElementam(Module1.Itogo, Module1.Const_zapenitabris)
+        Module1.otcjsivnutrennie = Module1.PoElementam(Module1.Itogo, Module1.Const_otcjsivnutrennie)
         If RadioButton4.Checked Then ' Ccылка на тип стены коэффицент
             Module1.otcjsivnutrennie = Module1.otcjsivnutrennie * 1.0
         ElseIf RadioButton5.Checked Then
@@ -783,10 +783,10 @@ Public Class Form1
         ElseIf RadioButton6.Checked Then 'Ccылка на тип стены коэффицент
             Module1.otcjsivnutrennie = Module1.otcjsivnutrennie * 1.7
         End If
-        Module1.podoconnik = Module1.PoElementam(Module1.Itogo, 17)
-        Module1.nalichnic_Zavorit = Module1.PoElementam(Module1.Itogo, 10)
-        Module1.Podpodoconnaya_Planca = Module1.PoElementam(Module1.Itogo, 5)
-        Module1.Pomit_Ocno = Module1.PoElementam(Module1.Itogo, 8)
+        Module1.podoconnik = Module1.PoElementam(Module1.Itogo, Module1.Const_podoconnik)
+        Module1.nalichnic_Zavorit = Module1.PoElementam(Module1.Itogo, Module1.Const_nalichnic_Zavorit)
+        Module1.Podpodoconnaya_Planca = Module1.PoElementam(Module1.Itogo, Module1.Const_Podpodoconnaya_Planca)
+        Module1.Pomit_Ocno = Module1.PoElementam(Module1.Itogo, Module1.Const_Pomit_Ocno)
 
         ' Считывание цены доставки
         Try

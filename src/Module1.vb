@@ -52,8 +52,8 @@ Module Module1
         PoElementam = Rez
     End Function
     ''' <summary>
-    ''' The rates below are Byte, so each must stay within 0 to 255; each is meant as the konstanta
-    ''' argument of PoElementam.
+    ''' The rates below are Byte, so each must stay within 0 to 255; Form1's calculation passes each
+    ''' as the konstanta argument of PoElementam.
     ''' </summary>
     Public Const Const_ocnomontach As Byte = 26
     Public Const Const_ocnodemontach As Byte = 20

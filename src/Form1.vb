@@ -133,9 +133,7 @@ Public Class Form1
               New System.IO.StreamReader("c:\WINDOWS\NewFolder\zenadostavka.txt")
             Dim zbk As String = zb.ReadToEnd()
             zb.Close()
-            Dim dos As String
-            dos = zbk
-            Module1.dostavka = CInt(dos)
+            Module1.dostavka = CInt(zbk)
         Catch
         End Try
 
@@ -144,9 +142,7 @@ Public Class Form1
               New System.IO.StreamReader("c:\WINDOWS\NewFolder\zenamoskitka.txt")
             Dim zbk2 As String = zb2.ReadToEnd()
             zb2.Close()
-            Dim mos As String
-            mos = zbk2
-            Module1.moskitka = CInt(mos)
+            Module1.moskitka = CInt(zbk2)
         Catch
         End Try
 
@@ -155,9 +151,7 @@ Public Class Form1
               New System.IO.StreamReader("c:\WINDOWS\NewFolder\ogranichitel.txt")
             Dim zbk3 As String = zb3.ReadToEnd()
             zb3.Close()
-            Dim ogr As String
-            ogr = zbk3
-            Module1.ogranichitel = CInt(ogr)
+            Module1.ogranichitel = CInt(zbk3)
         Catch
         End Try
 
@@ -168,12 +162,7 @@ Public Class Form1
 
         Dim toollogota2 As New ToolTip
         toollogota2.SetToolTip(TextBox6, "Введите ширину второго окна в милимметрах")
-        Dim toolCena As New ToolTip
-        Dim b2 As String
-        Dim a2 As String
-        b2 = " руб. Цена доставки"
-        a2 = Module1.dostavka & b2
-        TextBox15.Text = a2 ' Выводим цену доставки 
+        TextBox15.Text = Module1.dostavka & " руб. Цена доставки" ' Выводим цену доставки 
     End Sub
 
     Private Sub TextBox12_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -273,10 +262,6 @@ Public Class Form1
 
     Private Sub MenuItem14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem14.Click
         ' Узнаем установочную стоимость цену 
-        Dim MyMessage As String
-        Dim MyMessage2 As String
-        MyMessage2 = " рублей цена монтажа окна 1400*1300 "
-
         Dim MessText As String = "Введите рыночную стоимость установки окна в вашем регионе,размер высота  окна 1400 ширина 1300,без стоимости доставки и материалов.Например**** рублей"
         Dim Messcap As String = "Рыночная цена монтажа"
         Try
@@ -288,7 +273,6 @@ Public Class Form1
       New System.IO.StreamWriter("c:\WINDOWS\NewFolder\zena.txt")
         MyFile.WriteLine(Module1.Summarinok)
         MyFile.Close()
-        MyMessage = Module1.Summarinok & MyMessage2
 
 
     End Sub
@@ -356,9 +340,7 @@ Public Class Form1
             New System.IO.StreamWriter("c:\WINDOWS\NewFolder\zenadostavka.txt")
         MyFile.WriteLine(Module1.dostavka)
         MyFile.Close()
-        Dim dost As String
-        dost = Module1.dostavka & Messcap
-        TextBox15.Text = dost
+        TextBox15.Text = Module1.dostavka & Messcap
 
     End Sub
 
@@ -817,7 +799,7 @@ Public Class Form1
         'Конец считывания ограничителя открывания 
         '
         ' На этом уровне данные по элементам уже есть , осталось только добавить цены
-        If TextBox9.Text = CStr(0) Then
+        If TextBox9.Text = "0" Then
             MsgBox("Заполните все нужные поля данными или перейдите в другие типы окон или балконная группа с 1 окном.")
 
         End If

@@ -47,9 +47,7 @@ Module Module1
     ''' 10 * 26 / 1.97, about 131.98.
     ''' </summary>
     Public Function PoElementam(ByVal Itogo As Double, ByVal konstanta As Byte) As Double
-        Dim Rez As Double
-        Rez = (Itogo / 100) * (konstanta / Odin_Prjzent)
-        PoElementam = Rez
+        PoElementam = (Itogo / 100) * (konstanta / Odin_Prjzent)
     End Function
     ''' <summary>
     ''' The rates below are Byte, so each must stay within 0 to 255; Form1's calculation passes each

@@ -156,12 +156,12 @@ Public Class Form1
         End Try
 
         ' Создаем экземпляр объекта подсказки
-        Dim toollogota As New ToolTip
+        Dim toolVisota As New ToolTip
         ' задаём текст подсказки для указанного элемента управления
-        toollogota.SetToolTip(TextBox1, "Введите высоту окна в милимметрах")
+        toolVisota.SetToolTip(TextBox1, "Введите высоту окна в милимметрах")
 
-        Dim toollogota2 As New ToolTip
-        toollogota2.SetToolTip(TextBox6, "Введите ширину второго окна в милимметрах")
+        Dim toolShirina2 As New ToolTip
+        toolShirina2.SetToolTip(TextBox6, "Введите ширину второго окна в милимметрах")
         TextBox15.Text = Module1.dostavka & " руб. Цена доставки" ' Выводим цену доставки 
     End Sub
 
@@ -803,8 +803,8 @@ Public Class Form1
             MsgBox("Заполните все нужные поля данными или перейдите в другие типы окон или балконная группа с 1 окном.")
 
         End If
-        Dim Oknet As String
-        Oknet = TextBox12.Text
+        Dim strChtukMoskitka As String
+        strChtukMoskitka = TextBox12.Text
         If CheckBox1.Checked Then
             TextBox12.Enabled = True
         ElseIf CheckBox1.Checked = False Then
@@ -814,10 +814,10 @@ Public Class Form1
         Try
             If CheckBox1.Checked = False Then
                 Module1.moskitka = 0
-            ElseIf ((CheckBox1.Checked = True) And (Oknet = "")) Then
+            ElseIf ((CheckBox1.Checked = True) And (strChtukMoskitka = "")) Then
                 Module1.moskitka = Module1.moskitka * 1
-            ElseIf ((CheckBox1.Checked = True) And (Oknet <> 0)) Then
-                Module1.moskitka = Module1.moskitka * CInt(Oknet)
+            ElseIf ((CheckBox1.Checked = True) And (strChtukMoskitka <> 0)) Then
+                Module1.moskitka = Module1.moskitka * CInt(strChtukMoskitka)
             End If
         Catch
             ' Если введено количество не числом, то сбрасываем

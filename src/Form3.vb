@@ -1,5 +1,3 @@
-Imports System.IO
-
 Partial Public Class Form3
 
     Public Sub New()
